@@ -15,8 +15,12 @@ Public Class frmMain
         Dim strInput As String = InputBox("Enter a number to add to the Array", "Add a Number")
         ' Cancel returns an empty string, which is not numeric, so nothing is added.
         If Not IsNumeric(strInput) Then Exit Sub
-        ' CInt rounds fractions, e.g. "3.7" becomes 4.
-        intNew = CInt(strInput)
+        ' CInt rounds fractions, e.g. "3.7" becomes 4; a number outside the Integer range is not added.
+        Try
+            intNew = CInt(strInput)
+        Catch ex As OverflowException
+            Exit Sub
+        End Try
         'ReDim the array using Preserve to hold one more element
         ReDim Preserve numbers(numbers.Count)
         'Assign the new value to the last element in the array
